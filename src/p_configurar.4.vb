@@ -578,11 +578,12 @@ Partial Public Class p_configurar
     Private Sub imagen1size_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imagen1size.ValueChanged
         Try
             ' Both sides use the same percentage of the display, so the image keeps the display's
-            ' aspect ratio. For example, 20 on a 1920x1080 display gives 384x216. The stored
-            ' setting is this pixel size, not the percentage.
+            ' aspect ratio. For example, 20 on a 1920x1080 display gives 384x216. The display
+            ' uses this pixel size; the percentage is kept for the track bar.
             p_pantalla.PictureBox1.Size = New Size(CInt((p_pantalla.Width * imagen1size.Value) / 100), CInt((p_pantalla.Height * imagen1size.Value) / 100))
             imagen1EtiWidth.Text = "Tamaño:" & imagen1size.Value.ToString
             My.Settings.imagen1Size = p_pantalla.PictureBox1.Size
+            My.Settings.imagen1scroll = imagen1size.Value
             My.Settings.Save()
         Catch ex As Exception
             log.WriteToLog("Error:(botoin1widht_scroll)")
@@ -626,6 +627,7 @@ Partial Public Class p_configurar
             p_pantalla.PictureBox2.Size = New Size(CInt((p_pantalla.Width * imagen2size.Value) / 100), CInt((p_pantalla.Height * imagen2size.Value) / 100))
             imagen2EtiWidth.Text = "Tamaño:" & imagen2size.Value.ToString
             My.Settings.imagen2Size = p_pantalla.PictureBox2.Size
+            My.Settings.imagen2scroll = imagen2size.Value
             My.Settings.Save()
         Catch ex As Exception
             log.WriteToLog("Error:(imagen2width_scroll)")

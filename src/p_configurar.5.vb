@@ -14,9 +14,10 @@ Partial Public Class p_configurar
             Dim picW As Double = p_pantalla.Width * imagen3size.Value / 100
             p_pantalla.PictureBox3.Size = New Size(picW, pich)
             imagen3EtiWidth.Text = "Tamaño:" & imagen3size.Value.ToString
-            ' The pixel size is stored, not the percentage, so it reflects the display size at the
+            ' The pixel size is stored beside the percentage, so it reflects the display size at the
             ' moment of the change.
             My.Settings.imagen3Size = p_pantalla.PictureBox3.Size
+            My.Settings.imagen3scroll = imagen3size.Value
             My.Settings.Save()
 
         Catch ex As Exception
@@ -66,6 +67,7 @@ Partial Public Class p_configurar
             p_pantalla.PictureBox4.Size = New Size(picW, pich)
             imagen4EtiWidth.Text = "Tamaño:" & imagen4size.Value.ToString
             My.Settings.imagen4Size = p_pantalla.PictureBox4.Size
+            My.Settings.imagen4scroll = imagen4size.Value
             My.Settings.Save()
         Catch ex As Exception
             log.WriteToLog("Error:(imagen4width_scroll)")
@@ -183,10 +185,10 @@ Partial Public Class p_configurar
             If filters.VideoInputDevices.Count > 0 And cboVideoSources.Items.Count > 0 Then
                 p_pantalla.playercontrol.Visible = False
                 p_pantalla.panelTV.Visible = True
-                ' Panel size is a percentage of this settings form's size. A form 600 pixels high
+                ' Panel size is a percentage of the display's size. A display 600 pixels high
                 ' with videoHeight 50 gives a 300-pixel panel.
-                p_pantalla.panelTV.Height = Me.Height * My.Settings.videoHeight / 100
-                p_pantalla.panelTV.Width = Me.Width * My.Settings.videoWidth / 100
+                p_pantalla.panelTV.Height = p_pantalla.Height * My.Settings.videoHeight / 100
+                p_pantalla.panelTV.Width = p_pantalla.Width * My.Settings.videoWidth / 100
 
                 Me.Cursor = Cursors.AppStarting
                 p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(cboVideoDevices.SelectedIndex), Nothing, True)
@@ -205,7 +207,7 @@ Partial Public Class p_configurar
                         p_pantalla.capture.Tuner.TuningSpace = DefaultTuningSpace
                         p_pantalla.capture.Tuner.CountryCode = NumericUpDown2.Value
                         p_pantalla.capture.Tuner.SetFrequency(LastTvFrequency)
-                        p_pantalla.capture.Tuner.Channel = NumericUpDown1.Value
+                        p_pantalla.capture.Tuner.Channel = TvCanal.Value
 
                     End If
                     ' The preview goes to Panel1 on this form, not to the display's panelTV.
@@ -236,8 +238,8 @@ Partial Public Class p_configurar
             If filters.VideoInputDevices.Count > 0 Then
                 p_pantalla.playercontrol.Visible = False
                 p_pantalla.panelTV.Visible = True
-                p_pantalla.panelTV.Height = Me.Height * My.Settings.videoHeight / 100
-                p_pantalla.panelTV.Width = Me.Width * My.Settings.videoWidth / 100
+                p_pantalla.panelTV.Height = p_pantalla.Height * My.Settings.videoHeight / 100
+                p_pantalla.panelTV.Width = p_pantalla.Width * My.Settings.videoWidth / 100
 
                 Me.Cursor = Cursors.AppStarting
                 p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
@@ -318,9 +320,9 @@ Partial Public Class p_configurar
 
             If Not p_pantalla.capture Is Nothing Then
                 If chkMostrarTV.Checked Then
-                    p_pantalla.capture.Stop()
-                Else
                     Play(p_configurar.tipoPantalla.TV)
+                Else
+                    p_pantalla.capture.Stop()
                 End If
             End If
 

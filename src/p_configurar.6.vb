@@ -25,7 +25,7 @@ Partial Public Class p_configurar
                 ' one. An unlisted item leaves the size unchanged.
                 My.Settings.TvFrameSize = p_pantalla.capture.FrameSize
             Catch ex As Exception
-                log.WriteToLog("Error:(cboInputType_SelectedIndexChanged)")
+                log.WriteToLog("Error:(cboFrameSizes_SelectedIndexChanged)")
                 log.WriteToLog(ex)
             End Try
         End If
