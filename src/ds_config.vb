@@ -25,7 +25,8 @@ Partial Public Class ds_config
             Columns.Add("nombre", GetType(String))
             Columns.Add("texto", GetType(String))
             Columns.Add("color", GetType(Integer))
-            Columns.Add("estado", GetType(Boolean))
+            ' Como en la base, un mensaje nuevo está activo.
+            Columns.Add("estado", GetType(Boolean)).DefaultValue = True
         End Sub
     End Class
 End Class

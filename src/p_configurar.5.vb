@@ -78,7 +78,7 @@ Partial Public Class p_configurar
     End Sub
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles botAbrirLogs.ButtonClick
         ' The log folder is the settings value "logs" under the user's roaming application data.
-        Dim WorkPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & My.Settings.logs & "\"
+        Dim WorkPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & IO.Path.DirectorySeparatorChar & My.Settings.logs & IO.Path.DirectorySeparatorChar
         ' The folder is created first so Explorer always opens an existing path.
         If Not IO.Directory.Exists(WorkPath) Then IO.Directory.CreateDirectory(WorkPath)
         System.Diagnostics.Process.Start("explorer.exe", WorkPath)

@@ -1446,6 +1446,7 @@ Partial Class p_configurar
         '
         'MensajesDataGridView
         '
+        Me.MensajesDataGridView.AllowUserToAddRows = False
         Me.MensajesDataGridView.AllowUserToOrderColumns = True
         Me.MensajesDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -1661,7 +1662,7 @@ Partial Class p_configurar
         '
         'NombreTextBox
         '
-        Me.NombreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "nombre", True))
+        Me.NombreTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "nombre", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NombreTextBox.Location = New System.Drawing.Point(111, 43)
         Me.NombreTextBox.Name = "NombreTextBox"
         Me.NombreTextBox.Size = New System.Drawing.Size(213, 20)
@@ -1678,7 +1679,7 @@ Partial Class p_configurar
         '
         'TextoTextBox
         '
-        Me.TextoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "texto", True))
+        Me.TextoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "texto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TextoTextBox.Location = New System.Drawing.Point(111, 70)
         Me.TextoTextBox.MaxLength = 250
         Me.TextoTextBox.Multiline = True
@@ -1688,7 +1689,7 @@ Partial Class p_configurar
         '
         'OrdenTextBox
         '
-        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True))
+        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OrdenTextBox.Location = New System.Drawing.Point(333, 100)
         Me.OrdenTextBox.Name = "OrdenTextBox"
         Me.OrdenTextBox.Size = New System.Drawing.Size(77, 20)
@@ -1696,7 +1697,7 @@ Partial Class p_configurar
         '
         'ColorTextBox
         '
-        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True))
+        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ColorTextBox.Location = New System.Drawing.Point(111, 100)
         Me.ColorTextBox.Name = "ColorTextBox"
         Me.ColorTextBox.Size = New System.Drawing.Size(115, 20)
@@ -1704,7 +1705,7 @@ Partial Class p_configurar
         '
         'EstadoCheckBox
         '
-        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MensajesBindingSource, "estado", True))
+        Me.EstadoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MensajesBindingSource, "estado", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.EstadoCheckBox.Location = New System.Drawing.Point(390, 41)
         Me.EstadoCheckBox.Name = "EstadoCheckBox"
         Me.EstadoCheckBox.Size = New System.Drawing.Size(15, 24)

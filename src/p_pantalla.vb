@@ -42,6 +42,9 @@ Public Class p_pantalla
 
     Private Sub p_pantalla_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         p_configurar.ExitCapture()
+        ' La configuración se cierra con la pantalla; Mono no puede liberarla después de terminar el programa.
+        p_configurar.Close()
+        My.Forms.p_configurar = Nothing
     End Sub
 
     'doble clic en cualquier parte de la pantalla abre la configuración
