@@ -51,9 +51,10 @@ Public Class PantallaTests
                 Ajustes.ultimo_ticket = "0"
                 Dim pantalla As p_pantalla = Arrancar()
                 Sql("INSERT INTO tickets (ticket, puesto, idpantalla) VALUES ('CA3', 'escritorio 2', 1), ('ZZ9', 'caja 1', 2)")
-                pantalla.cargarTickets(True)
-                pantalla.cargarTickets(True)
+                ' The display's timer brings the new call; a later reload does not read it again.
+                Esperar(8000, Function() pantalla.PanelTickets.Controls.Count > 0)
                 Assert.Equal({"CA3 - escritorio 2"}, pantalla.PanelTickets.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                pantalla.cargarTickets(True)
                 Esperar(5000, Function() Llamadas("espeak").Length > 0)
                 Esperar(300)
                 Assert.Equal(1, Llamadas("espeak").Length)
