@@ -37,6 +37,7 @@ Namespace ds_configTableAdapters
         Inherits System.ComponentModel.Component
 
         Private conexion As MySqlConnection
+        Private cadenaUsada As String
         Private adaptador As MySqlDataAdapter
 
         Public Property ClearBeforeFill As Boolean = True
@@ -54,7 +55,6 @@ Namespace ds_configTableAdapters
                 Return conexion
             End Get
         End Property
-        Private cadenaUsada As String
 
         Private ReadOnly Property Adapter As MySqlDataAdapter
             Get
@@ -70,8 +70,9 @@ Namespace ds_configTableAdapters
                             cmd.Parameters.Add(New MySqlParameter With {.ParameterName = "@" & columna, .SourceColumn = columna})
                         Next
                     Next
-                    adaptador.UpdateCommand.Parameters.Add(New MySqlParameter With {.ParameterName = "@id", .SourceColumn = "id", .SourceVersion = DataRowVersion.Original})
-                    adaptador.DeleteCommand.Parameters.Add(New MySqlParameter With {.ParameterName = "@id", .SourceColumn = "id", .SourceVersion = DataRowVersion.Original})
+                    For Each cmd As MySqlCommand In {adaptador.UpdateCommand, adaptador.DeleteCommand}
+                        cmd.Parameters.Add(New MySqlParameter With {.ParameterName = "@id", .SourceColumn = "id", .SourceVersion = DataRowVersion.Original})
+                    Next
                 End If
                 Return adaptador
             End Get

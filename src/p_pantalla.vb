@@ -152,17 +152,21 @@ Public Class p_pantalla
                     da.Fill(llamados)
                 End Using
             End Using
-            mostrarTickets(llamados.Rows.Cast(Of DataRow).Select(Function(f) f("ticket").ToString & " " & My.Settings.separador & " " & f("puesto").ToString).ToList)
+            mostrarTickets(llamados.Rows.Cast(Of DataRow).Select(Function(f) lineaTicket(f("ticket").ToString, f("puesto").ToString)).ToList)
 
             ' Del más antiguo al más nuevo, para leerlos en el orden en que fueron llamados.
+            Dim ultimo As Integer = CInt(Val(My.Settings.ultimo_ticket))
             For i As Integer = llamados.Rows.Count - 1 To 0 Step -1
                 Dim fila As DataRow = llamados.Rows(i)
-                If CInt(fila("id")) > CInt(Val(My.Settings.ultimo_ticket)) Then
+                If CInt(fila("id")) > ultimo Then
                     If My.Settings.Lectura Then leerTicket(fila("ticket").ToString, fila("puesto").ToString)
-                    My.Settings.ultimo_ticket = fila("id").ToString
-                    My.Settings.Save()
+                    ultimo = CInt(fila("id"))
                 End If
             Next
+            If ultimo.ToString <> My.Settings.ultimo_ticket Then
+                My.Settings.ultimo_ticket = ultimo.ToString
+                My.Settings.Save()
+            End If
         Catch ex As Exception
             log.WriteToLog("Error:(cargarTickets)")
             log.WriteToLog(ex)
@@ -172,12 +176,16 @@ Public Class p_pantalla
     Public Sub MostrarTicketsEjemplo(ByVal mostrar As Boolean)
         If mostrar Then
             ticketsEjemplo = True
-            Dim separador As String = " " & My.Settings.separador & " "
-            mostrarTickets(New List(Of String) From {"CA3" & separador & "escritorio 2", "CA2" & separador & "escritorio 1", "CB1" & separador & "caja 3"})
+            mostrarTickets(New List(Of String) From {lineaTicket("CA3", "escritorio 2"), lineaTicket("CA2", "escritorio 1"), lineaTicket("CB1", "caja 3")})
         Else
             cargarTickets(True)
         End If
     End Sub
+
+    'ticket, separador y puesto, como los muestra la lista
+    Private Function lineaTicket(ByVal ticket As String, ByVal puesto As String) As String
+        Return ticket & " " & My.Settings.separador & " " & puesto
+    End Function
 
     Private Sub mostrarTickets(ByVal lineas As List(Of String))
         PanelTickets.SuspendLayout()

@@ -75,7 +75,7 @@ Namespace DirectX.Capture
 
     Public Class Tuner
         Friend Captura As Capture
-        Private pais, espacio, canal, frecuencia As Integer
+        Private pais, canal, frecuencia As Integer
         Private entrada As DShowNET.TunerInputType
 
         Public ReadOnly Property MinFrequency As Integer = 44000000
@@ -92,13 +92,6 @@ Namespace DirectX.Capture
         End Property
 
         Public Property TuningSpace As Integer
-            Get
-                Return espacio
-            End Get
-            Set(value As Integer)
-                espacio = value
-            End Set
-        End Property
 
         Public Property InputType As DShowNET.TunerInputType
             Get

@@ -34,24 +34,22 @@ Namespace MarqueControl.Controls
             End Set
         End Property
 
-        Private Function Anchos(g As Graphics) As Integer()
-            Return Elements.Select(Function(el) TextRenderer.MeasureText(g, el.Text & "   ", el.Font).Width).ToArray
+        Private Function Anchos() As Integer()
+            Return Elements.Select(Function(el) TextRenderer.MeasureText(el.Text & "   ", el.Font).Width).ToArray
         End Function
 
         Private Sub reloj_Tick(sender As Object, e As EventArgs) Handles reloj.Tick
             If Elements.Count = 0 OrElse Not Visible Then Return
             desplazamiento += 1
-            Using g As Graphics = CreateGraphics()
-                ' Once the whole text has gone past the left edge, it comes in again on the right.
-                If desplazamiento > Width + Anchos(g).Sum Then desplazamiento = 0
-            End Using
+            ' Once the whole text has gone past the left edge, it comes in again on the right.
+            If desplazamiento > Width + Anchos().Sum Then desplazamiento = 0
             Invalidate()
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim x As Integer = Width - desplazamiento
-            Dim anchosTexto As Integer() = Anchos(e.Graphics)
+            Dim anchosTexto As Integer() = Anchos()
             For i As Integer = 0 To Elements.Count - 1
                 Dim el As Entity.TextElement = Elements(i)
                 Dim y As Integer = (Height - el.Font.Height) \ 2
