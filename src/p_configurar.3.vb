@@ -317,6 +317,10 @@ Partial Public Class p_configurar
         End Try
 
     End Sub
+    'Un mensaje agregado pasa a ser el registro actual, como en Windows (Mono no mueve la posición).
+    Private Sub MensajesBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles MensajesBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(MensajesBindingSource(e.NewIndex), DataRowView).IsNew Then MensajesBindingSource.Position = e.NewIndex
+    End Sub
 #End Region
 
 #Region "Videos"

@@ -1689,7 +1689,7 @@ Partial Class p_configurar
         '
         'OrdenTextBox
         '
-        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OrdenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "orden", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.OrdenTextBox.Location = New System.Drawing.Point(333, 100)
         Me.OrdenTextBox.Name = "OrdenTextBox"
         Me.OrdenTextBox.Size = New System.Drawing.Size(77, 20)
@@ -1697,7 +1697,7 @@ Partial Class p_configurar
         '
         'ColorTextBox
         '
-        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MensajesBindingSource, "color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.ColorTextBox.Location = New System.Drawing.Point(111, 100)
         Me.ColorTextBox.Name = "ColorTextBox"
         Me.ColorTextBox.Size = New System.Drawing.Size(115, 20)

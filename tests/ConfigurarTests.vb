@@ -58,31 +58,46 @@ Public Class ConfigurarTests
     End Sub
 
     <Fact>
-    Public Sub Un_mensaje_agregado_se_guarda_y_luego_se_modifica_y_se_borra()
+    Public Sub Un_mensaje_agregado_junto_a_otros_se_guarda_y_luego_se_modifica_y_se_borra()
         Run(Sub()
                 Preparar()
+                For Each texto As String In {"Uno", "Dos", "Tres"}
+                    Sql("INSERT INTO mensajes (orden, nombre, texto, color, estado) VALUES (LENGTH(@p0), 'a', @p0, -65536, 1)", texto)
+                Next
+                Dim guardados As Object() = Filas("SELECT * FROM mensajes ORDER BY id").Rows.Cast(Of DataRow).Select(Function(f) String.Join("|", f.ItemArray)).ToArray
                 Dim pantalla As p_pantalla = Arrancar()
                 Dim config As p_configurar = Configurar(pantalla)
                 config.TabControl1.SelectedTab = config.Mensajes
                 config.BindingNavigatorAddNewItem.PerformClick()
-                config.NombreTextBox.Text = "aviso"
-                config.TextoTextBox.Text = "Bienvenidos"
-                config.OrdenTextBox.Text = "1"
-                config.ColorTextBox.Text = "-65536"
+                Assert.Equal("4", config.BindingNavigatorPositionItem.Text)
+                Teclear(config.NombreTextBox, "nuevo")
+                Teclear(config.TextoTextBox, "Cuatro")
+                Teclear(config.OrdenTextBox, "x")
+                Teclear(config.OrdenTextBox, "7")
+                Teclear(config.ColorTextBox, "-256")
                 config.MensajesBindingNavigatorSaveItem.PerformClick()
-                Dim guardado As DataTable = Filas("SELECT nombre, texto, orden, color, estado FROM mensajes")
-                Assert.Equal({"aviso", "Bienvenidos", 1, -65536, True}, guardado.Rows(0).ItemArray)
+                Dim nuevo As DataTable = Filas("SELECT nombre, texto, orden, color, estado FROM mensajes WHERE nombre = 'nuevo'")
+                Assert.Equal({"nuevo", "Cuatro", 7, -256, True}, nuevo.Rows(0).ItemArray)
 
                 ' Editing reloads the display's band, which shows what is saved.
+                config.BindingNavigatorMoveFirstItem.PerformClick()
+                config.BindingNavigatorMoveLastItem.PerformClick()
                 config.TextoTextBox.Text = "Pase adelante"
-                Assert.Equal({"Bienvenidos"}, pantalla.mensajes.Elements.Select(Function(el) el.Text))
+                Assert.Equal({"Uno", "Dos", "Tres", "Cuatro"}, pantalla.mensajes.Elements.Select(Function(el) el.Text))
                 config.MensajesBindingNavigatorSaveItem.PerformClick()
-                Assert.Equal("Pase adelante", Filas("SELECT texto FROM mensajes").Rows(0)(0))
+                Assert.Equal("Pase adelante", Filas("SELECT texto FROM mensajes WHERE nombre = 'nuevo'").Rows(0)(0))
 
                 config.BindingNavigatorDeleteItem.PerformClick()
                 config.MensajesBindingNavigatorSaveItem.PerformClick()
-                Assert.Equal(0, Filas("SELECT id FROM mensajes").Rows.Count)
+                Assert.Equal(guardados, Filas("SELECT * FROM mensajes ORDER BY id").Rows.Cast(Of DataRow).Select(Function(f) String.Join("|", f.ItemArray)).ToArray)
             End Sub)
+    End Sub
+
+    ' Types into a text box key by key, as a user does.
+    Private Sub Teclear(caja As TextBox, texto As String)
+        For i As Integer = 1 To texto.Length
+            caja.Text = texto.Substring(0, i)
+        Next
     End Sub
 
     <Fact>
