@@ -64,7 +64,8 @@ Public Class ConfigurarTests
                 For Each texto As String In {"Uno", "Dos", "Tres"}
                     Sql("INSERT INTO mensajes (orden, nombre, texto, color, estado) VALUES (LENGTH(@p0), 'a', @p0, -65536, 1)", texto)
                 Next
-                Dim guardados As Object() = Filas("SELECT * FROM mensajes ORDER BY id").Rows.Cast(Of DataRow).Select(Function(f) String.Join("|", f.ItemArray)).ToArray
+                Dim filasGuardadas = Function() Filas("SELECT * FROM mensajes ORDER BY id").Rows.Cast(Of DataRow).Select(Function(f) String.Join("|", f.ItemArray)).ToArray
+                Dim guardados As String() = filasGuardadas()
                 Dim pantalla As p_pantalla = Arrancar()
                 Dim config As p_configurar = Configurar(pantalla)
                 config.TabControl1.SelectedTab = config.Mensajes
@@ -89,7 +90,7 @@ Public Class ConfigurarTests
 
                 config.BindingNavigatorDeleteItem.PerformClick()
                 config.MensajesBindingNavigatorSaveItem.PerformClick()
-                Assert.Equal(guardados, Filas("SELECT * FROM mensajes ORDER BY id").Rows.Cast(Of DataRow).Select(Function(f) String.Join("|", f.ItemArray)).ToArray)
+                Assert.Equal(guardados, filasGuardadas())
             End Sub)
     End Sub
 
