@@ -102,7 +102,7 @@ Partial Public Class p_configurar
 
                 TextBox1.Text = My.Settings.multimedia
 
-                lblFuenteTickets.Text = My.Settings.ticketsFuente.FontFamily.ToString & " " & My.Settings.ticketsFuente.Size.ToString
+                lblFuenteTickets.Text = My.Settings.ticketsFuente.FontFamily.Name & " " & My.Settings.ticketsFuente.Size.ToString
                 lblFuenteMensajes.Text = My.Settings.mensajes_font & " " & My.Settings.mensajes_size
 
                 chkMostrarVideo.Checked = My.Settings.mostrarVideo
@@ -133,9 +133,8 @@ Partial Public Class p_configurar
 
                 Dim voces As ReadOnlyCollection(Of InstalledVoice) = p_objSynth.GetInstalledVoices
 
-                ' With no installed voices, voces(0) throws; the Catch logs it, every setting
-                ' below this point stays unloaded and FlagConfigCargada stays False.
-                Dim vz As VoiceInfo = voces(0).VoiceInfo
+                ' With no installed voices, vz stays Nothing and the list stays empty.
+                Dim vz As VoiceInfo = If(voces.Count > 0, voces(0).VoiceInfo, Nothing)
 
                 For Each voz As InstalledVoice In voces
                     vz = voz.VoiceInfo
@@ -245,10 +244,11 @@ Partial Public Class p_configurar
             FontDialog1.Font = f
             res = FontDialog1.ShowDialog()
             If res = Windows.Forms.DialogResult.OK Then
-
-                lblFuenteMensajes.Text = FontDialog1.Font.Name & " " & FontDialog1.Font.Size
+                ' The dialog gives points; the size is kept in pixels, as f was built.
+                Dim tamano As Single = FontDialog1.Font.SizeInPoints * f.Size / f.SizeInPoints
+                lblFuenteMensajes.Text = FontDialog1.Font.Name & " " & tamano
                 My.Settings.mensajes_font = FontDialog1.Font.Name
-                My.Settings.mensajes_size = FontDialog1.Font.Size
+                My.Settings.mensajes_size = tamano
 
                 My.Settings.Save()
                 actualizarMensajes(True)

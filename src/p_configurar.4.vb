@@ -6,10 +6,9 @@ Partial Public Class p_configurar
 
     Private Sub CargarPlayList()
         Try
-            ' An empty playlist leaves the list box untouched, so the old names stay shown.
-            ' Otherwise the list is refilled by name in playlist order.
+            ' The list is emptied and refilled by name in playlist order.
+            ListBox1.Items.Clear()
             If p_pantalla.Playlist.count > 0 Then
-                ListBox1.Items.Clear()
                 For intIndex As Integer = 0 To p_pantalla.Playlist.count - 1
                     ListBox1.Items.Add(p_pantalla.Playlist.Item(intIndex).name)
                 Next
@@ -547,8 +546,8 @@ Partial Public Class p_configurar
             If System.IO.Directory.Exists(Application.StartupPath) Then
                 OpenFileDialog1.InitialDirectory = Application.StartupPath
             End If
-            OpenFileDialog1.ShowDialog()
-            If Not (OpenFileDialog1.FileName = String.Empty) Then
+            res = OpenFileDialog1.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK And Not (OpenFileDialog1.FileName = String.Empty) Then
                 imagen1Image.Text = OpenFileDialog1.FileName
                 ' Only the path is stored and shown, and the picture is loaded from that path
                 ' through ImageLocation.
@@ -598,8 +597,8 @@ Partial Public Class p_configurar
             If System.IO.Directory.Exists(Application.StartupPath) Then
                 OpenFileDialog1.InitialDirectory = Application.StartupPath
             End If
-            OpenFileDialog1.ShowDialog()
-            If Not (OpenFileDialog1.FileName = String.Empty) Then
+            res = OpenFileDialog1.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK And Not (OpenFileDialog1.FileName = String.Empty) Then
                 imagen2Image.Text = OpenFileDialog1.FileName
                 p_pantalla.PictureBox2.ImageLocation = OpenFileDialog1.FileName
                 My.Settings.imagen2Image = imagen2Image.Text
@@ -642,8 +641,8 @@ Partial Public Class p_configurar
             If System.IO.Directory.Exists(Application.StartupPath) Then
                 OpenFileDialog1.InitialDirectory = Application.StartupPath
             End If
-            OpenFileDialog1.ShowDialog()
-            If Not (OpenFileDialog1.FileName = String.Empty) Then
+            res = OpenFileDialog1.ShowDialog()
+            If res = Windows.Forms.DialogResult.OK And Not (OpenFileDialog1.FileName = String.Empty) Then
                 imagen3Image.Text = OpenFileDialog1.FileName
                 p_pantalla.PictureBox3.ImageLocation = OpenFileDialog1.FileName
                 My.Settings.imagen3Image = imagen3Image.Text

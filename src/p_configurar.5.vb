@@ -31,9 +31,9 @@ Partial Public Class p_configurar
         Try
 
             If System.IO.Directory.Exists(Application.StartupPath) Then OpenFileDialog1.InitialDirectory = Application.StartupPath
-            OpenFileDialog1.ShowDialog()
-            ' An empty FileName means nothing was chosen. The current image and setting are kept.
-            If OpenFileDialog1.FileName = String.Empty Then
+            res = OpenFileDialog1.ShowDialog()
+            ' Cancel or an empty FileName means nothing was chosen. The current image and setting are kept.
+            If res <> Windows.Forms.DialogResult.OK Or OpenFileDialog1.FileName = String.Empty Then
                 Exit Sub
             End If
             imagen4Image.Text = OpenFileDialog1.FileName
@@ -100,7 +100,8 @@ Partial Public Class p_configurar
             detectar()
 
 
-            p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(1), Nothing, True)
+            ExitCapture()
+            p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
 
             p_pantalla.capture.Tuner.CountryCode = DefaultCountryCode
             p_pantalla.capture.Tuner.TuningSpace = 1
@@ -139,6 +140,8 @@ Partial Public Class p_configurar
                 cboVideoDevices.Items.Add(xdevice.Name)
             Next
             cboVideoSources.Items.Clear()
+            ' With no capture yet, the sources listed are those of the first device.
+            If p_pantalla.capture Is Nothing Then p_pantalla.capture = New DirectX.Capture.Capture(p_pantalla.filters.VideoInputDevices(0), Nothing, True)
             p_pantalla.capture.VideoSources = Nothing
             Dim vidSource As DirectX.Capture.Source = p_pantalla.capture.VideoSource
             For indice As Integer = 0 To p_pantalla.capture.VideoSources.Count - 1
@@ -155,6 +158,7 @@ Partial Public Class p_configurar
 
             ' The device comes from the stored index TvVideoInputDevice, written when a device is
             ' picked in cboVideoDevices.
+            ExitCapture()
             p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(My.Settings.TvVideoInputDevice), Nothing, True)
 
             p_pantalla.capture.Tuner.CountryCode = DefaultCountryCode
@@ -191,7 +195,9 @@ Partial Public Class p_configurar
                 p_pantalla.panelTV.Width = p_pantalla.Width * My.Settings.videoWidth / 100
 
                 Me.Cursor = Cursors.AppStarting
-                p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(cboVideoDevices.SelectedIndex), Nothing, True)
+                xfilter = filters.VideoInputDevices(cboVideoDevices.SelectedIndex)
+                ExitCapture()
+                p_pantalla.capture = New DirectX.Capture.Capture(xfilter, Nothing, True)
                 p_pantalla.capture.VideoSource = p_pantalla.capture.VideoSources(cboVideoSources.SelectedIndex)
                 If Not p_pantalla.capture.dxUtils Is Nothing Then
 
@@ -220,6 +226,9 @@ Partial Public Class p_configurar
                 MsgBox("No se encuentra un dispositivo de captura de TV", MsgBoxStyle.Exclamation, "Error al detectar TV")
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Arrow
+            log.WriteToLog("Error:(Button1_Click_1)")
+            log.WriteToLog(ex)
         End Try
     End Sub
 
@@ -242,6 +251,7 @@ Partial Public Class p_configurar
                 p_pantalla.panelTV.Width = p_pantalla.Width * My.Settings.videoWidth / 100
 
                 Me.Cursor = Cursors.AppStarting
+                ExitCapture()
                 p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
                 p_pantalla.capture.VideoSource = p_pantalla.capture.VideoSources(0)
                 If Not p_pantalla.capture.dxUtils Is Nothing Then
@@ -285,9 +295,9 @@ Partial Public Class p_configurar
         ' FlagConfigCargada keeps this handler quiet while saved settings are loaded into the
         ' controls. Loading therefore neither retunes the device nor rewrites the setting.
         If FlagConfigCargada = True Then
-            ' The channel reaches the tuner only while the TV panel is visible. The setting is
-            ' stored either way.
-            If Not p_pantalla.capture Is Nothing And p_pantalla.panelTV.Visible = True Then p_pantalla.capture.Tuner.Channel = TvCanal.Value
+            ' The channel reaches the tuner, when the card has one, only while the TV panel is
+            ' visible. The setting is stored either way.
+            If Not p_pantalla.capture Is Nothing AndAlso Not p_pantalla.capture.Tuner Is Nothing And p_pantalla.panelTV.Visible = True Then p_pantalla.capture.Tuner.Channel = TvCanal.Value
             My.Settings.TvCanal = TvCanal.Value
         End If
     End Sub
@@ -402,10 +412,11 @@ Partial Public Class p_configurar
 
     Private Sub cboVideoDevices_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboVideoDevices.SelectedIndexChanged
         ' Device changes are applied only in TV mode and only after settings have loaded.
-        If FlagConfigCargada = True And ModoPantallaTV.Checked = True Then
+        If FlagConfigCargada = True And ModoPantallaTV.Checked = True And cboVideoDevices.SelectedIndex > -1 Then
             Try
 
 
+                ExitCapture()
                 p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(cboVideoDevices.SelectedIndex), Nothing, True)
                 p_pantalla.capture.dxUtils.VideoStandard = My.Settings.TvVideoStandard
 
@@ -437,7 +448,7 @@ Partial Public Class p_configurar
     End Sub
 
     Private Sub cboVideoSources_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboVideoSources.SelectedIndexChanged
-        If FlagConfigCargada = True And ModoPantallaTV.Checked = True Then
+        If FlagConfigCargada = True And ModoPantallaTV.Checked = True And cboVideoSources.SelectedIndex > -1 Then
             ' The combo box was filled in VideoSources order, so the selected index addresses the
             ' same source.
             p_pantalla.capture.VideoSource = p_pantalla.capture.VideoSources(cboVideoSources.SelectedIndex)

@@ -32,7 +32,7 @@ Partial Public Class p_configurar
     End Sub
 
     Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
-        If FlagConfigCargada And Me.ModoPantallaTV.Checked Then
+        If FlagConfigCargada And Me.ModoPantallaTV.Checked AndAlso Not p_pantalla.capture Is Nothing AndAlso Not p_pantalla.capture.Tuner Is Nothing Then
             ' The device is set first, so a rejected country code is never saved.
             p_pantalla.capture.Tuner.CountryCode = Convert.ToInt32(Me.NumericUpDown2.Value)
             My.Settings.TvCountryCode = Convert.ToInt32(Me.NumericUpDown2.Value)

@@ -248,7 +248,7 @@ Public Class p_pantalla
         Try
             If capture IsNot Nothing Then
                 capture.Stop()
-                capture.PreviewWindow = Nothing
+                capture.Dispose()
             End If
             If Not cargar Then Return
             capture = New DirectX.Capture.Capture(filters.VideoInputDevices(My.Settings.TvVideoInputDevice), Nothing, True)

@@ -105,6 +105,7 @@ Public Class ConfigurarTests
     Public Sub Ocultar_los_mensajes_y_cambiar_su_velocidad_llega_a_la_banda()
         Run(Sub()
                 Preparar()
+                Ajustes.mensajes_size = "48"
                 Dim pantalla As p_pantalla = Arrancar()
                 Dim config As p_configurar = Configurar(pantalla)
                 config.chkMostrarMensajes.Checked = True
@@ -114,6 +115,11 @@ Public Class ConfigurarTests
                 config.velocidadMensajes.Value = If(config.velocidadMensajes.Value = 990, 970, 990)
                 Evento(config.velocidadMensajes, "OnScroll")
                 Assert.Equal(config.velocidadMensajes.Value, pantalla.mensajes.Speed)
+
+                ' The font dialog works in points; accepted unchanged, the size in pixels stays.
+                Contestar("OK")
+                Evento(config.mensajes_font, "OnClick")
+                Assert.Equal("48", Ajustes.mensajes_size)
             End Sub)
     End Sub
 

@@ -95,6 +95,20 @@ Public Class PantallaTests
                 Dim valor As Integer = config.imagen1size.Value
                 Assert.True(pantalla.PictureBox1.Visible)
                 Assert.Equal(CInt(pantalla.Width * valor / 100), pantalla.PictureBox1.Width)
+
+                ' A file chosen for one picture is not given to the next one when its dialog is cancelled.
+                Dim archivo As String = IO.Path.Combine(Carpeta, "logo.png")
+                Using imagen As New Bitmap(1, 1)
+                    imagen.Save(archivo)
+                End Using
+                Dim imagen2 As String = Ajustes.imagen2Image
+                Contestar("Open", archivo)
+                Evento(config.imagen1Boton, "OnClick")
+                Assert.Equal(archivo, Ajustes.imagen1Image)
+                Contestar("Cancel")
+                Evento(config.Imagen2Boton, "OnClick")
+                Assert.Equal(imagen2, Ajustes.imagen2Image)
+                Assert.Equal(imagen2, config.imagen2Image.Text)
                 config.Close()
                 Assert.Equal(valor, Configurar(pantalla).imagen1size.Value)
             End Sub)
@@ -145,6 +159,49 @@ Public Class PantallaTests
                 Assert.Equal(7, pantalla.capture.Tuner.Channel)
                 Assert.Same(config.Panel1, pantalla.capture.PreviewWindow)
                 Assert.Equal(CInt(pantalla.Width * Ajustes.videoWidth / 100), pantalla.panelTV.Width)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub En_modo_video_detectar_lista_las_fuentes_y_cada_vista_previa_libera_la_anterior()
+        Run(Sub()
+                Preparar()
+                Dim pantalla As p_pantalla = Arrancar()
+                Dim config As p_configurar = Configurar(pantalla)
+                Evento(config.btnDetectarTV, "OnClick")
+                Assert.Equal({"Tuner", "Composite"}, config.cboVideoSources.Items.Cast(Of String))
+
+                ' With no device chosen the preview fails; the error is logged and the cursor is back.
+                Evento(config.Button1, "OnClick")
+                Dim log As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), Ajustes.logs, Now.ToString("yyyyMMdd") & ".log"))
+                Assert.Contains("Error:(Button1_Click_1)", log)
+                Assert.Equal(Cursors.Arrow, config.Cursor)
+
+                config.cboVideoDevices.SelectedIndex = 0
+                config.cboVideoSources.SelectedIndex = 0
+                Evento(config.Button1, "OnClick")
+                Dim primera As DirectX.Capture.Capture = pantalla.capture
+                Evento(config.Button1, "OnClick")
+                Assert.Null(primera.PreviewWindow)
+                Assert.Same(config.Panel1, pantalla.capture.PreviewWindow)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Con_una_tarjeta_sin_sintonizador_se_libera_la_anterior_y_cambiar_canal_o_pais_no_cierra_el_programa()
+        Run(Sub()
+                Preparar("TV")
+                Dim pantalla As p_pantalla = Arrancar()
+                Dim config As p_configurar = Configurar(pantalla)
+                Evento(config.btnDetectarTV, "OnClick")
+                Dim anterior As DirectX.Capture.Capture = pantalla.capture
+                config.cboVideoDevices.SelectedIndex = 1
+                Assert.Null(anterior.PreviewWindow)
+                Assert.Equal({"Composite"}, config.cboVideoSources.Items.Cast(Of String))
+
+                config.TvCanal.Value = If(config.TvCanal.Value = 9, 10, 9)
+                Assert.Equal(CInt(config.TvCanal.Value), Ajustes.TvCanal)
+                config.NumericUpDown2.Value += 1
             End Sub)
     End Sub
 

@@ -19,7 +19,8 @@ Public Class Cierre
 End Class
 
 ' Runs each test on one UI thread, as the program runs its forms; espeak-ng and explorer.exe are
-' replaced by scripts that write down how they were called, and one stand-in capture card is set.
+' replaced by scripts that write down how they were called, and two stand-in capture cards are set,
+' the second with no tuner.
 Public Module Ui
 
     Public Const Conexion As String = "Data Source=localhost;Initial Catalog=colavirtual;Persist Security Info=True;User ID=sa"
@@ -32,7 +33,7 @@ Public Module Ui
         Guion("espeak-ng", "if [ ""$1"" = --voices ]; then exec /usr/bin/espeak-ng --voices; fi; echo ""$@"" >> espeak.txt")
         Guion("explorer.exe", "echo ""$1"" >> explorer.txt")
         Environment.SetEnvironmentVariable("PATH", Carpeta & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Environment.SetEnvironmentVariable("CAPTURE_DEVICES", "Tarjeta A=Tuner,Composite")
+        Environment.SetEnvironmentVariable("CAPTURE_DEVICES", "Tarjeta A=Tuner,Composite;Tarjeta B=Composite")
         Dim hilo As New Thread(Sub()
                                    For Each accion As Action In cola.GetConsumingEnumerable()
                                        accion()
@@ -110,7 +111,31 @@ Public Module Ui
         Ajustes.conexion = Conexion
         Ajustes.ModoPantalla = modo
         Ajustes.multimedia = Carpeta
+        Ajustes.TvVideoInputDevice = 0
     End Sub
+
+    ' Answers the next file or font dialog, once it is open, with one of its buttons, as a user
+    ' would; a file name, when given, is typed first.
+    Public Sub Contestar(boton As String, Optional archivo As String = Nothing)
+        Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler reloj.Tick, Sub()
+                                   Dim dialogo As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = "DialogForm")
+                                   If dialogo Is Nothing Then Return
+                                   reloj.Dispose()
+                                   If archivo IsNot Nothing Then Todos(dialogo).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
+                                   Todos(dialogo).OfType(Of Button).First(Function(b) b.Text = boton).PerformClick()
+                               End Sub
+        reloj.Start()
+    End Sub
+
+    Private Iterator Function Todos(control As Control) As IEnumerable(Of Control)
+        For Each hijo As Control In control.Controls
+            Yield hijo
+            For Each nieto As Control In Todos(hijo)
+                Yield nieto
+            Next
+        Next
+    End Function
 
     Public Sub Cerrar()
         For Each abierto As Form In Application.OpenForms.Cast(Of Form).ToList
