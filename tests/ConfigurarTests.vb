@@ -46,15 +46,11 @@ Public Class ConfigurarTests
 
     ' Answers the connection dialog, once it is open, as a user would.
     Private Sub Responder(respuesta As DialogResult, cadena As String)
-        Dim reloj As New Timer With {.Interval = 50}
-        AddHandler reloj.Tick, Sub()
-                                   Dim dialogo = Application.OpenForms.OfType(Of SQL_Connection_Dialog.SQL_Connection_Dialog).FirstOrDefault
-                                   If dialogo Is Nothing Then Return
-                                   reloj.Dispose()
-                                   dialogo.ConnectionString = cadena
-                                   dialogo.DialogResult = respuesta
-                               End Sub
-        reloj.Start()
+        AlAbrirse(Function(f) TypeOf f Is SQL_Connection_Dialog.SQL_Connection_Dialog,
+                  Sub(dialogo)
+                      CType(dialogo, SQL_Connection_Dialog.SQL_Connection_Dialog).ConnectionString = cadena
+                      dialogo.DialogResult = respuesta
+                  End Sub)
     End Sub
 
     <Fact>

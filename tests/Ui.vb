@@ -114,18 +114,26 @@ Public Module Ui
         Ajustes.TvVideoInputDevice = 0
     End Sub
 
-    ' Answers the next file or font dialog, once it is open, with one of its buttons, as a user
-    ' would; a file name, when given, is typed first.
-    Public Sub Contestar(boton As String, Optional archivo As String = Nothing)
+    ' Does to the next dialog that fits, once it is open, what a user would do.
+    Public Sub AlAbrirse(cual As Func(Of Form, Boolean), accion As Action(Of Form))
         Dim reloj As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler reloj.Tick, Sub()
-                                   Dim dialogo As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = "DialogForm")
+                                   Dim dialogo As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(cual)
                                    If dialogo Is Nothing Then Return
                                    reloj.Dispose()
-                                   If archivo IsNot Nothing Then Todos(dialogo).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
-                                   Todos(dialogo).OfType(Of Button).First(Function(b) b.Text = boton).PerformClick()
+                                   accion(dialogo)
                                End Sub
         reloj.Start()
+    End Sub
+
+    ' Answers the next file or font dialog with one of its buttons; a file name, when given, is
+    ' typed first.
+    Public Sub Contestar(boton As String, Optional archivo As String = Nothing)
+        AlAbrirse(Function(f) f.GetType.Name = "DialogForm",
+                  Sub(dialogo)
+                      If archivo IsNot Nothing Then Todos(dialogo).OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
+                      Todos(dialogo).OfType(Of Button).First(Function(b) b.Text = boton).PerformClick()
+                  End Sub)
     End Sub
 
     Private Iterator Function Todos(control As Control) As IEnumerable(Of Control)
