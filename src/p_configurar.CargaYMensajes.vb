@@ -232,7 +232,7 @@ Partial Public Class p_configurar
     End Sub
 
     'Muestra u oculta los mensajes 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMostrarMensajes.CheckedChanged
+    Private Sub chkMostrarMensajes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMostrarMensajes.CheckedChanged
         My.Settings.mostrarMensajes = chkMostrarMensajes.Checked
         p_pantalla.mensajes.Visible = chkMostrarMensajes.Checked
         My.Settings.Save()
@@ -340,7 +340,7 @@ Partial Public Class p_configurar
 
     End Sub
 
-    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volumen.Scroll
+    Private Sub volumen_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volumen.Scroll
         My.Settings.videoVolumen = volumen.Value
         ' Windows Media Player accepts volumes from 0 to 100.
         p_pantalla.playercontrol.settings.volume = volumen.Value
@@ -422,7 +422,7 @@ Partial Public Class p_configurar
 #End Region
 
 #Region "NAVI CAMARA"
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExtensionesVideo.TextChanged
+    Private Sub txtExtensionesVideo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtExtensionesVideo.TextChanged
         ' The setting is saved on every keystroke.
         My.Settings.extensionesVideo = txtExtensionesVideo.Text
         My.Settings.Save()

@@ -4,7 +4,7 @@ Imports System.Drawing.Drawing2D
 Partial Public Class p_configurar
     Inherits System.Windows.Forms.Form
 
-    Private Sub imagen3Width_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles imagen3size.ValueChanged
+    Private Sub imagen3size_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles imagen3size.ValueChanged
         Try
 
             ' Size is a percentage of the display form, not of the image. With a 1920x1080 display
@@ -59,7 +59,7 @@ Partial Public Class p_configurar
 
     End Sub
 
-    Private Sub imagen4Width_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles imagen4size.ValueChanged
+    Private Sub imagen4size_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles imagen4size.ValueChanged
         Try
 
             Dim pich As Double = p_pantalla.Height * imagen4size.Value / 100
@@ -76,7 +76,7 @@ Partial Public Class p_configurar
         End Try
 
     End Sub
-    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles botAbrirLogs.ButtonClick
+    Private Sub botAbrirLogs_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles botAbrirLogs.ButtonClick
         ' The log folder is the settings value "logs" under the user's roaming application data.
         Dim WorkPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & IO.Path.DirectorySeparatorChar & My.Settings.logs & IO.Path.DirectorySeparatorChar
         ' The folder is created first so Explorer always opens an existing path.
@@ -176,11 +176,11 @@ Partial Public Class p_configurar
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetectarTV.Click
+    Private Sub btnDetectarTV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetectarTV.Click
         detectar()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
 
 
@@ -227,7 +227,7 @@ Partial Public Class p_configurar
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Arrow
-            log.WriteToLog("Error:(Button1_Click_1)")
+            log.WriteToLog("Error:(Button1_Click)")
             log.WriteToLog(ex)
         End Try
     End Sub

@@ -119,7 +119,7 @@ Partial Public Class p_configurar
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MostrarTicketsEjemplo.CheckedChanged
+    Private Sub MostrarTicketsEjemplo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MostrarTicketsEjemplo.CheckedChanged
         p_pantalla.MostrarTicketsEjemplo(MostrarTicketsEjemplo.Checked)
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class p_configurar
         End Try
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
+    Private Sub PictureBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
         ' Each preset sets these values in code, which raises the matching ValueChanged handlers
         ' that resize the display panels and save. A value equal to the current one raises no
         ' event, so that panel keeps the size it already has.
@@ -253,7 +253,7 @@ Partial Public Class p_configurar
 
 
     End Sub
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.DoubleClick
+    Private Sub PictureBox2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.DoubleClick
         mensajesWidth.Value = 100
         mensajesHeight.Value = 10
 
@@ -271,7 +271,7 @@ Partial Public Class p_configurar
 
 
     End Sub
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.DoubleClick
+    Private Sub PictureBox3_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.DoubleClick
         ' The image is made visible before its size is set. When imagen1size is already 20, no
         ' size event fires and the picture keeps its current size.
         imagen1Visible.Checked = True
@@ -292,7 +292,7 @@ Partial Public Class p_configurar
         imagen4Visible.Checked = False
 
     End Sub
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.DoubleClick
+    Private Sub PictureBox4_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.DoubleClick
         mensajesWidth.Value = 79
         mensajesHeight.Value = 11
 
@@ -312,7 +312,7 @@ Partial Public Class p_configurar
     End Sub
 
 
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.DoubleClick
+    Private Sub PictureBox5_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.DoubleClick
         imagen2Visible.Checked = True
         imagen2size.Value = 38
 
@@ -331,7 +331,7 @@ Partial Public Class p_configurar
         imagen4Visible.Checked = False
     End Sub
 
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.DoubleClick
+    Private Sub PictureBox6_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.DoubleClick
 
         imagen3Visible.Checked = True
         imagen3size.Value = 38
@@ -386,21 +386,21 @@ Partial Public Class p_configurar
         Me.CambiarPantalla()
     End Sub
 
-    Private Sub TabPage1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Videos.DoubleClick
+    Private Sub Videos_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Videos.DoubleClick
         Me.CambiarPantalla()
     End Sub
 
-    Private Sub TabPage2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mensajes.DoubleClick
+    Private Sub Mensajes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mensajes.DoubleClick
         Me.CambiarPantalla()
     End Sub
 
 
-    Private Sub TabPage3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tickets.DoubleClick
+    Private Sub Tickets_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tickets.DoubleClick
         Me.CambiarPantalla()
     End Sub
 
    
-    Private Sub TabPage4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Diseño.DoubleClick
+    Private Sub Diseño_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Diseño.DoubleClick
         Me.CambiarPantalla()
     End Sub
 

@@ -174,7 +174,7 @@ Public Class PantallaTests
                 ' With no device chosen the preview fails; the error is logged and the cursor is back.
                 Evento(config.Button1, "OnClick")
                 Dim log As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), Ajustes.logs, Now.ToString("yyyyMMdd") & ".log"))
-                Assert.Contains("Error:(Button1_Click_1)", log)
+                Assert.Contains("Error:(Button1_Click)", log)
                 Assert.Equal(Cursors.Arrow, config.Cursor)
 
                 config.cboVideoDevices.SelectedIndex = 0
