@@ -133,12 +133,8 @@ Partial Public Class p_configurar
 
                 Dim voces As ReadOnlyCollection(Of InstalledVoice) = p_objSynth.GetInstalledVoices
 
-                ' With no installed voices, vz stays Nothing and the list stays empty.
-                Dim vz As VoiceInfo = If(voces.Count > 0, voces(0).VoiceInfo, Nothing)
-
                 For Each voz As InstalledVoice In voces
-                    vz = voz.VoiceInfo
-                    TicketVoces.Items.Add(vz.Name.ToString)
+                    TicketVoces.Items.Add(voz.VoiceInfo.Name)
                 Next
 
                 TicketVelocidad.Value = My.Settings.LecturaVelocidad
@@ -228,7 +224,7 @@ Partial Public Class p_configurar
 #Region "Configurar mensajes"
     'actualiza los mensajes en el formulario p_pantalla
     Private Sub actualizarMensajes(ByVal cargar As Boolean)
-        p_pantalla.cargarMensajes((True))
+        p_pantalla.cargarMensajes(True)
     End Sub
 
     'Muestra u oculta los mensajes 

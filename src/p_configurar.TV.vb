@@ -104,7 +104,7 @@ Partial Public Class p_configurar
             p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(0), Nothing, True)
 
             p_pantalla.capture.Tuner.CountryCode = DefaultCountryCode
-            p_pantalla.capture.Tuner.TuningSpace = 1
+            p_pantalla.capture.Tuner.TuningSpace = DefaultTuningSpace
             ' The range is set before Value because NumericUpDown rejects a Value outside
             ' Minimum..Maximum. The bounds come from the tuner just created.
             NumericUpDown1.Maximum = p_pantalla.capture.Tuner.MaxFrequency
@@ -128,10 +128,6 @@ Partial Public Class p_configurar
         Try
 
 
-            Dim vidDevice As DirectX.Capture.Filter = Nothing
-            If Not p_pantalla.capture Is Nothing Then
-                vidDevice = p_pantalla.capture.VideoDevice
-            End If
             cboVideoDevices.Items.Clear()
             ' Devices are listed in the same order as filters.VideoInputDevices, so a
             ' SelectedIndex from this box indexes that collection directly.
@@ -143,7 +139,6 @@ Partial Public Class p_configurar
             ' With no capture yet, the sources listed are those of the first device.
             If p_pantalla.capture Is Nothing Then p_pantalla.capture = New DirectX.Capture.Capture(p_pantalla.filters.VideoInputDevices(0), Nothing, True)
             p_pantalla.capture.VideoSources = Nothing
-            Dim vidSource As DirectX.Capture.Source = p_pantalla.capture.VideoSource
             For indice As Integer = 0 To p_pantalla.capture.VideoSources.Count - 1
                 Dim xsource As DirectX.Capture.Source = p_pantalla.capture.VideoSources.Item(indice)
                 cboVideoSources.Items.Add(xsource.Name)
@@ -162,7 +157,7 @@ Partial Public Class p_configurar
             p_pantalla.capture = New DirectX.Capture.Capture(filters.VideoInputDevices(My.Settings.TvVideoInputDevice), Nothing, True)
 
             p_pantalla.capture.Tuner.CountryCode = DefaultCountryCode
-            p_pantalla.capture.Tuner.TuningSpace = 1
+            p_pantalla.capture.Tuner.TuningSpace = DefaultTuningSpace
             p_pantalla.capture.Tuner.SetFrequency(LastTvFrequency)
             ' Frame size is fixed at 720x480 here rather than read from TvFrameSize.
             p_pantalla.capture.FrameSize = New Size(720, 480)
@@ -273,7 +268,7 @@ Partial Public Class p_configurar
                 ' in the image handlers.
                 My.Settings.TvVideoInputDevice = 0
                 My.Settings.TvVideoSource = 0
-                My.Settings.TvVideoStandard = 1
+                My.Settings.TvVideoStandard = DShowNET.AnalogVideoStandard.NTSC_M
                 My.Settings.TvFrameSize = New Size(720, 480)
                 My.Settings.TvCanal = 4
                 ' When the value changes, TvCanal's ValueChanged handler runs. Once settings have
@@ -426,7 +421,6 @@ Partial Public Class p_configurar
 
                 ' Sources belong to a device, so the list is rebuilt for the newly opened one.
                 cboVideoSources.Items.Clear()
-                Dim tempi As DirectX.Capture.Source = p_pantalla.capture.VideoSource
                 For iTemp As Integer = 0 To p_pantalla.capture.VideoSources.Count - 1
                     xsource = p_pantalla.capture.VideoSources.Item(iTemp)
                     cboVideoSources.Items.Add(xsource.Name)

@@ -407,7 +407,7 @@ Partial Public Class p_configurar
     Private Sub p_configurar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyCode carries no modifier bits, so F2 with Shift, Ctrl or Alt also switches the
         ' screen.
-        If CInt(e.KeyCode And Keys.KeyCode) = CInt(Keys.F2) Then
+        If e.KeyCode = Keys.F2 Then
 
             Me.CambiarPantalla()
 
@@ -489,10 +489,9 @@ Partial Public Class p_configurar
             ' Determino en qué pantalla está el formulario
             Dim myCurrentScreen As Screen = Screen.FromControl(Me)
             ' Obtengo la pantalla indicada, reiniciando el contador si llegase al final
-            Dim myNextScreenIndex As Integer = Array.IndexOf(myAllScreens, myCurrentScreen)
-            ' The current screen's index is replaced by vMonitor, and a value equal to the screen
-            ' count wraps to 0. The offset is still measured from the screen the form is on now.
-            myNextScreenIndex = vMonitor
+            ' A value equal to the screen count wraps to 0. The offset is still measured from the
+            ' screen the form is on now.
+            Dim myNextScreenIndex As Integer = vMonitor
             If myNextScreenIndex = myAllScreens.Length Then
                 myNextScreenIndex = 0
             End If
